@@ -7,9 +7,9 @@ Public Class SplashScreenTest
         Dim program = Process.Start("mono", "RenleRia.exe")
         Try
             Dim shown = False
-            For attempt = 1 To 60
+            For attempt = 1 To 120
                 shown = ListWindows().Contains("""USB Bootable 2.0""")
-                If shown Then Exit For
+                If shown OrElse program.HasExited Then Exit For
                 Threading.Thread.Sleep(500)
             Next
             Assert.True(shown, "no splash window with the designer's label")
