@@ -31,7 +31,7 @@ Partial Class SplashScreen1
         ' 
         ' PictureBox1
         ' 
-        PictureBox1.Image = (CType(My.Resources.Resources._28_32_splash, System.Drawing.Image))
+        PictureBox1.Image = My.Resources.Resources._28_32_splash
         PictureBox1.Location = New System.Drawing.Point(0, 0)
         PictureBox1.Name = "PictureBox1"
         PictureBox1.Size = New System.Drawing.Size(496, 303)
@@ -41,7 +41,7 @@ Partial Class SplashScreen1
         ' 
         ' PictureBox2
         ' 
-        PictureBox2.Image = (CType(My.Resources.Resources.Logo, System.Drawing.Image))
+        PictureBox2.Image = My.Resources.Resources.Logo
         PictureBox2.Location = New System.Drawing.Point(0, 0)
         PictureBox2.Name = "PictureBox2"
         PictureBox2.Size = New System.Drawing.Size(203, 55)
